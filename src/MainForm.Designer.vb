@@ -1,0 +1,53 @@
+Partial Class MainForm
+	Inherits System.Windows.Forms.Form
+
+	Friend WithEvents _stopButton As System.Windows.Forms.Button
+	Friend WithEvents _progressBar As System.Windows.Forms.ProgressBar
+	Friend WithEvents _optionsListBox As System.Windows.Forms.ListBox
+	Friend WithEvents _mainToolStrip As System.Windows.Forms.ToolStrip
+	Friend WithEvents _addFilesButton As System.Windows.Forms.ToolStripButton
+	Friend WithEvents _addFolderButton As System.Windows.Forms.ToolStripButton
+	Friend WithEvents _removeSelectedButton As System.Windows.Forms.ToolStripButton
+	Friend WithEvents _clearFileListButton As System.Windows.Forms.ToolStripButton
+	Friend WithEvents _toolbarSeparator10 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents _openTargetButton As System.Windows.Forms.ToolStripButton
+	Friend WithEvents _toolbarSeparator11 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents _settingsButton As System.Windows.Forms.ToolStripButton
+	Friend WithEvents _toolbarSeparator12 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents _selectCommandSplitButton As System.Windows.Forms.ToolStripSplitButton
+	Friend WithEvents _acceptRejectMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents _removeObjectsMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents _menuSeparator14 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents _changePageSetupMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents _splitPagesMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents _menuSeparator15 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents _convertButton As System.Windows.Forms.ToolStripButton
+	Friend WithEvents _toolbarSeparator13 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents _optionButton As System.Windows.Forms.Button
+	Friend WithEvents _removeHeaderFooterMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents _mergeAllMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents _filesLabel As System.Windows.Forms.Label
+	Friend WithEvents _acceptChangesRadio As System.Windows.Forms.RadioButton
+	Friend WithEvents _rejectChangesRadio As System.Windows.Forms.RadioButton
+	Friend WithEvents _turnOffTrackCheck As System.Windows.Forms.CheckBox
+	Friend WithEvents _panel3 As System.Windows.Forms.Panel
+	Friend WithEvents _settingsPanel As System.Windows.Forms.Panel
+	Friend WithEvents _keywordsGroup As System.Windows.Forms.GroupBox
+	Friend WithEvents _radioButton9 As System.Windows.Forms.RadioButton
+	Friend WithEvents _radioButton10 As System.Windows.Forms.RadioButton
+	Friend WithEvents _keywordsTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents _managerGroup As System.Windows.Forms.GroupBox
+	Friend WithEvents _radioButton13 As System.Windows.Forms.RadioButton
+	Friend WithEvents _radioButton14 As System.Windows.Forms.RadioButton
+	Friend WithEvents _managerTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents _categoryGroup As System.Windows.Forms.GroupBox
+	Friend WithEvents _radioButton15 As System.Windows.Forms.RadioButton
+	Friend WithEvents _radioButton16 As System.Windows.Forms.RadioButton
+	Friend WithEvents _categoryTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents _subjectGroup As System.Windows.Forms.GroupBox
+	Friend WithEvents _radioButton5 As System.Windows.Forms.RadioButton
+	Friend WithEvents _radioButton6 As System.Windows.Forms.RadioButton
+	Friend WithEvents _subjectTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents _companyGroup As System.Windows.Forms.GroupBox
+	Friend WithEvents _radioButton7 As System.Windows.Forms.RadioButton
+End Class
