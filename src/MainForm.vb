@@ -105,7 +105,6 @@ Partial Public Class MainForm
     Friend WithEvents _addFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _addFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _fileMenuSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _exitMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _toolsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _startFindReplaceMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _toolsSubMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -132,21 +131,21 @@ Partial Public Class MainForm
     Friend WithEvents _progressWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents _processPanel As System.Windows.Forms.Panel
     Friend WithEvents _processStatusLabel As System.Windows.Forms.Label
-    Friend WithEvents _radioButton8 As System.Windows.Forms.RadioButton
-    Friend WithEvents _companyTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _authorBox As System.Windows.Forms.GroupBox
-    Friend WithEvents _radioButton3 As System.Windows.Forms.RadioButton
-    Friend WithEvents _radioButton4 As System.Windows.Forms.RadioButton
-    Friend WithEvents _authorTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _titleBox As System.Windows.Forms.GroupBox
-    Friend WithEvents _radioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _radioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents _titleTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _commentBox As System.Windows.Forms.GroupBox
-    Friend WithEvents _radioButton17 As System.Windows.Forms.RadioButton
-    Friend WithEvents _radioButton18 As System.Windows.Forms.RadioButton
-    Friend WithEvents _commentTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _applyButton As System.Windows.Forms.Button
-    Friend WithEvents _backButton As System.Windows.Forms.Button
+    Friend WithEvents GetRadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents GetCompanyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetAuthorBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SetRadioButton32 As System.Windows.Forms.RadioButton
+    Friend WithEvents GetRadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents SetAuthorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetTitleBox As System.Windows.Forms.GroupBox
+    Friend WithEvents GetRadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents GetRadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GetTitleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetCommentBox As System.Windows.Forms.GroupBox
+    Friend WithEvents GetRadioButton17 As System.Windows.Forms.RadioButton
+    Friend WithEvents SetRadioButton18 As System.Windows.Forms.RadioButton
+    Friend WithEvents GetCommentTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetApplyButton As System.Windows.Forms.Button
+    Friend WithEvents SetBackButton As System.Windows.Forms.Button
 
 End Class

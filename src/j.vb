@@ -1,0 +1,2 @@
+Public Class j
+End Class

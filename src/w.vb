@@ -1,0 +1,2 @@
+Public Class w
+End Class
